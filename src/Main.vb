@@ -73,9 +73,9 @@ Public Class Main
 
 
             For Each elCurrent As EventLog In elLogs
-                ' The node text is the log's display name, and selecting the node passes that text
-                ' to DisplayLog as the log name.
-                ndxRoot.Nodes.Add(New TreeNode(elCurrent.LogDisplayName, 0, 0))
+                ' The node text is the log's display name, and its Name is the log name that
+                ' selecting the node passes to DisplayLog.
+                ndxRoot.Nodes.Add(elCurrent.Log, elCurrent.LogDisplayName, 0, 0)
             Next
 
             ndxRoot.Expand()
@@ -83,8 +83,10 @@ Public Class Main
 
         Catch ex As Exception
             MessageBox.Show("You have typed an invalid PC Name or access was denied to that PC." + vbLf + "Make sure you typed the name correctly and try again." + vbLf + vbLf + "Error message: " + ex.Message, "Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            ' After a failed connect, later logs are opened on the local machine.
+            ' After a failed connect, the local machine's logs are loaded again and later logs are
+            ' opened there.
             currentcomp = System.Environment.MachineName
+            If compname <> System.Environment.MachineName Then LoadLogs(System.Environment.MachineName)
             Exit Sub
         End Try
     End Sub
@@ -92,7 +94,8 @@ Public Class Main
     Sub DisplayLog(ByVal sLogName As String)
 
 
-        ' Create an EventLog variable to retrieve the log entries.
+        ' Create an EventLog variable to retrieve the log entries, and release the previous one.
+        If thelogs IsNot Nothing Then thelogs.Dispose()
         thelogs = New EventLog(sLogName, currentcomp)
         ' Clear the list        
         listevent.Items.Clear()
@@ -153,6 +156,7 @@ Public Class Main
             lItem.SubItems.Add(dEntry.Source)
             lItem.SubItems.Add(dEntry.UserName)
             lItem.ImageIndex = i
+            lItem.Tag = dEntry
 
 
         Next
@@ -230,7 +234,7 @@ Public Class Main
             End If
 
             listevent.Items.Clear()
-            DisplayLog(e.Node.Text)
+            DisplayLog(e.Node.Name)
 
         Catch ex As Exception
             Me.Text = "No Accessible Entries to Display"
@@ -246,8 +250,11 @@ Public Class Main
 
 
     Private Sub chkinfo_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkinfo.CheckedChanged
-        If chkinfo.Checked = True AndAlso listevent.Items.Count > 10 Then
-            listevent.Items.RemoveAt(10)
+        ' The box starts ticked; unticking it hides the listed Information rows.
+        If chkinfo.Checked = False Then
+            For Each item As ListViewItem In listevent.Items.Cast(Of ListViewItem)().Where(Function(r) r.Text = "Information").ToList()
+                listevent.Items.Remove(item)
+            Next
         End If
     End Sub
 
@@ -298,11 +305,10 @@ Public Class Main
         Dim newView As LogView
         newView = New LogView()
 
-        ' Get the entry in our entry list. We can use .Index
-        ' because we're a ListView, but you should
-        ' change this to whatever index you're using.
+        ' Get the entry in our entry list. Each row keeps its entry in Tag, so a row still opens
+        ' its own entry after other rows are removed.
 
-        newView.Populate(thelogs.Entries(listevent.SelectedItems(0).Index))
+        newView.Populate(listevent.SelectedItems(0).Tag)
         newView.ShowDialog()
 
     End Sub

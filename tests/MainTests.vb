@@ -15,7 +15,10 @@ Public Class MainTests
     <Fact>
     Public Sub SelectingALogListsItsEntriesWithIconsAndCounts()
         Using store As New LogStore()
-            store.Form.twlogs.SelectedNode = store.LogNode("Alpha")
+            ' On Windows a log's display name can differ from its log name; the node shows the former.
+            Dim alpha = store.LogNode("Alpha")
+            alpha.Text = "Alpha Events"
+            store.Form.twlogs.SelectedNode = alpha
             Dim rows = store.Form.listevent.Items.Cast(Of ListViewItem)()
             Assert.Equal({"Error", "Warning", "Information", "FailureAudit", "SuccessAudit", "Error"}, rows.Select(Function(r) r.Text))
             Assert.Equal({6, 5, 2, 3, 4, 6}, rows.Select(Function(r) r.ImageIndex))

@@ -54,6 +54,7 @@ Public Class ToolsTests
                      End Sub)
         store.Form.btnconnect.PerformClick()
         Assert.Equal("Error:", caption)
+        Assert.Equal("Viewing logs on:  " & Environment.MachineName, store.Form.lblpc.Text)
 
         store.Form.twlogs.SelectedNode = store.LogNode("Alpha")
         Dim thelogs = CType(GetType(Main).GetField("thelogs", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(store.Form), EventLog)
